@@ -1,0 +1,49 @@
+Partial Class GarvoNex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Process_0_Group As GroupBox
+    Friend WithEvents Process_0_Timer_3_Value As Label
+    Friend WithEvents Process_0_Timer_3_Label As Label
+    Friend WithEvents Process_0_Timer_2_Value As Label
+    Friend WithEvents Process_0_Timer_1_Value As Label
+    Friend WithEvents Process_0_Timer_2_Label As Label
+    Friend WithEvents Process_0_Timer_1_Label As Label
+    Friend WithEvents Process_0_Timer_0_Value As Label
+    Friend WithEvents Process_0_Timer_0_Label As Label
+    Friend WithEvents Process_0_Pause As Button
+    Friend WithEvents Process_0_State_7 As Button
+    Friend WithEvents Process_0_State_2 As Button
+    Friend WithEvents Process_0_State_3 As Button
+    Friend WithEvents Process_0_State_4 As Button
+    Friend WithEvents Process_0_State_5 As Button
+    Friend WithEvents Process_0_State_6 As Button
+    Friend WithEvents Process_0_State_0 As Button
+    Friend WithEvents Process_0_State_1 As Button
+    Friend WithEvents Process_0_Run As Button
+    Friend WithEvents Process_1_Group As GroupBox
+    Friend WithEvents Process_1_Timer_3_Value As Label
+    Friend WithEvents Process_1_Pause As Button
+    Friend WithEvents Process_1_State_7 As Button
+    Friend WithEvents Process_1_State_2 As Button
+    Friend WithEvents Process_1_Timer_3_Label As Label
+    Friend WithEvents Process_1_State_3 As Button
+    Friend WithEvents Process_1_State_4 As Button
+    Friend WithEvents Process_1_State_5 As Button
+    Friend WithEvents Process_1_Timer_2_Value As Label
+    Friend WithEvents Process_1_State_6 As Button
+    Friend WithEvents Process_1_State_0 As Button
+    Friend WithEvents Process_1_Timer_0_Label As Label
+    Friend WithEvents Process_1_Timer_0_Value As Label
+    Friend WithEvents Process_1_State_1 As Button
+    Friend WithEvents Process_1_Timer_1_Value As Label
+    Friend WithEvents Process_1_Run As Button
+    Friend WithEvents Process_1_Timer_1_Label As Label
+    Friend WithEvents Process_1_Timer_2_Label As Label
+    Friend WithEvents Process_2_Group As GroupBox
+    Friend WithEvents Process_2_Timer_3_Value As Label
+    Friend WithEvents Process_2_Pause As Button
+    Friend WithEvents Process_2_Timer_3_Label As Label
+    Friend WithEvents Process_2_State_7 As Button
+    Friend WithEvents Process_2_Timer_2_Value As Label
+    Friend WithEvents Process_2_State_2 As Button
+End Class

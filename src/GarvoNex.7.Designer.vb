@@ -1,0 +1,56 @@
+Partial Class GarvoNex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Process_4_Timer_2_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_4_State_6 As System.Windows.Forms.Button
+    Friend WithEvents Process_4_State_0 As System.Windows.Forms.Button
+    Friend WithEvents Process_4_State_1 As System.Windows.Forms.Button
+    Friend WithEvents Process_4_Run As System.Windows.Forms.Button
+    Friend WithEvents Out_9_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_6_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_12_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_7_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_10_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_13_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_14_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_8_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_11_Button As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_Control As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_Setup As System.Windows.Forms.TabPage
+    Friend WithEvents StatusBar1 As System.Windows.Forms.StatusBar
+    Friend WithEvents StatusBarPanel_Left As System.Windows.Forms.StatusBarPanel
+    Friend WithEvents StatusBarPanel_Center As System.Windows.Forms.StatusBarPanel
+    Friend WithEvents StatusBarPanel_Right As System.Windows.Forms.StatusBarPanel
+    Friend WithEvents GroupBox_FENRATRA_Info As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_Password As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Username As System.Windows.Forms.Label
+    Friend WithEvents Lbl_IP_Address As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Password As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Username As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_IP_Address As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Refresh_Names As System.Windows.Forms.Button
+    Friend WithEvents Timer_Msg_Queue As System.Timers.Timer
+    Friend WithEvents Timer_UI_Update As System.Timers.Timer
+    Friend WithEvents Timer_Load_Layout As System.Windows.Forms.Timer
+    Friend WithEvents Device_Name As System.Windows.Forms.Label
+    Friend WithEvents Temperature_0_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Temperature_0_Label As System.Windows.Forms.Label
+    Friend WithEvents Temperature_0_Value As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_0_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Setpoint_0_Label As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_0_Value As System.Windows.Forms.Label
+    Friend WithEvents Temperature_1_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Temperature_1_Label As System.Windows.Forms.Label
+    Friend WithEvents Temperature_1_Value As System.Windows.Forms.Label
+    Friend WithEvents Temperature_2_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Temperature_2_Label As System.Windows.Forms.Label
+    Friend WithEvents Temperature_2_Value As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_1_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Setpoint_1_Label As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_1_Value As System.Windows.Forms.Label
+    Friend WithEvents Temperature_3_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Temperature_3_Label As System.Windows.Forms.Label
+    Friend WithEvents Temperature_3_Value As System.Windows.Forms.Label
+    Friend WithEvents CB_EnableObjectCustomization As System.Windows.Forms.CheckBox
+End Class

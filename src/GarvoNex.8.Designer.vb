@@ -1,0 +1,51 @@
+Partial Class GarvoNex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Out_5_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_4_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_3_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_17_Button As System.Windows.Forms.Button
+    Friend WithEvents Image_1_Button As System.Windows.Forms.Button
+    Friend WithEvents Image_2_Button As System.Windows.Forms.Button
+    Friend WithEvents Image_3_Button As System.Windows.Forms.Button
+    Friend WithEvents Process_5_Group As System.Windows.Forms.GroupBox
+    Friend WithEvents Process_5_Timer_0_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_5_Timer_0_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_5_Timer_1_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_5_Timer_1_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_5_Timer_2_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_5_Timer_2_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_5_Timer_3_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_5_Timer_3_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_5_Pause As System.Windows.Forms.Button
+    Friend WithEvents Process_5_State_7 As System.Windows.Forms.Button
+    Friend WithEvents Process_5_State_2 As System.Windows.Forms.Button
+    Friend WithEvents Process_5_State_3 As System.Windows.Forms.Button
+    Friend WithEvents Process_5_State_4 As System.Windows.Forms.Button
+    Friend WithEvents Process_5_State_5 As System.Windows.Forms.Button
+    Friend WithEvents Process_5_State_6 As System.Windows.Forms.Button
+    Friend WithEvents Process_5_State_0 As System.Windows.Forms.Button
+    Friend WithEvents Process_5_State_1 As System.Windows.Forms.Button
+    Friend WithEvents Process_5_Run As System.Windows.Forms.Button
+    Friend WithEvents Out_16_Button As System.Windows.Forms.Button
+    Friend WithEvents Out_15_Button As System.Windows.Forms.Button
+    Friend WithEvents Process_7_Group As System.Windows.Forms.GroupBox
+    Friend WithEvents Process_7_Timer_0_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_7_Timer_0_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_7_Timer_1_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_7_Timer_1_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_7_Timer_2_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_7_Timer_2_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_7_Timer_3_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_7_Timer_3_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_7_Pause As System.Windows.Forms.Button
+    Friend WithEvents Process_7_State_7 As System.Windows.Forms.Button
+    Friend WithEvents Process_7_State_2 As System.Windows.Forms.Button
+    Friend WithEvents Process_7_State_3 As System.Windows.Forms.Button
+    Friend WithEvents Process_7_State_4 As System.Windows.Forms.Button
+    Friend WithEvents Process_7_State_5 As System.Windows.Forms.Button
+    Friend WithEvents Process_7_State_6 As System.Windows.Forms.Button
+    Friend WithEvents Process_7_State_0 As System.Windows.Forms.Button
+    Friend WithEvents Process_7_State_1 As System.Windows.Forms.Button
+    Friend WithEvents Process_7_Run As System.Windows.Forms.Button
+End Class

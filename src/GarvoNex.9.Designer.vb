@@ -1,0 +1,53 @@
+Partial Class GarvoNex
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Process_6_Group As System.Windows.Forms.GroupBox
+    Friend WithEvents Process_6_Timer_0_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_6_Timer_0_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_6_Timer_1_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_6_Timer_1_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_6_Timer_2_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_6_Timer_2_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_6_Timer_3_Value As System.Windows.Forms.Label
+    Friend WithEvents Process_6_Timer_3_Label As System.Windows.Forms.Label
+    Friend WithEvents Process_6_Pause As System.Windows.Forms.Button
+    Friend WithEvents Process_6_State_7 As System.Windows.Forms.Button
+    Friend WithEvents Process_6_State_2 As System.Windows.Forms.Button
+    Friend WithEvents Process_6_State_3 As System.Windows.Forms.Button
+    Friend WithEvents Process_6_State_4 As System.Windows.Forms.Button
+    Friend WithEvents Process_6_State_5 As System.Windows.Forms.Button
+    Friend WithEvents Process_6_State_6 As System.Windows.Forms.Button
+    Friend WithEvents Process_6_State_0 As System.Windows.Forms.Button
+    Friend WithEvents Process_6_State_1 As System.Windows.Forms.Button
+    Friend WithEvents Process_6_Run As System.Windows.Forms.Button
+    Friend WithEvents Setpoint_4_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Setpoint_4_Label As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_4_Value As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_3_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Setpoint_3_Label As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_3_Value As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_2_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Setpoint_2_Label As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_2_Value As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_6_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Setpoint_6_Label As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_6_Value As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_7_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Setpoint_7_Label As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_7_Value As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_5_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Setpoint_5_Label As System.Windows.Forms.Label
+    Friend WithEvents Setpoint_5_Value As System.Windows.Forms.Label
+    Friend WithEvents Temperature_7_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Temperature_7_Value As System.Windows.Forms.Label
+    Friend WithEvents Temperature_7_Label As System.Windows.Forms.Label
+    Friend WithEvents Temperature_6_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Temperature_6_Value As System.Windows.Forms.Label
+    Friend WithEvents Temperature_6_Label As System.Windows.Forms.Label
+    Friend WithEvents Temperature_5_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Temperature_5_Value As System.Windows.Forms.Label
+    Friend WithEvents Temperature_5_Label As System.Windows.Forms.Label
+    Friend WithEvents Temperature_4_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Temperature_4_Value As System.Windows.Forms.Label
+    Friend WithEvents Temperature_4_Label As System.Windows.Forms.Label
+End Class
