@@ -4,11 +4,6 @@ Imports System.Threading
 Partial Public Class GarvoNex
     Inherits System.Windows.Forms.Form
 
-    Delegate Function WRequestDelegate(ByVal URL As String, _
-                                        ByVal method As String, _
-                                        ByVal POSTdata As String) _
-                                        As String
-
     Private Sub DebugLog(ByVal sMessage As String)
         Debug.WriteLine(sMessage)
     End Sub
