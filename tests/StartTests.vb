@@ -1,0 +1,28 @@
+<TestFixture>
+Public Class StartTests
+
+    <TearDown>
+    Public Sub TearDown()
+        CloseMain()
+    End Sub
+
+    <Test>
+    Public Sub ShownFormLoadsSettingsAndLaysOutItsControls()
+        Dim rows As String =
+            "<control><Obj_Name>Device_Name</Obj_Name><User_Desc>Kettle</User_Desc><Loc_X>120</Loc_X><Loc_Y>210</Loc_Y><Size_W>300</Size_W><Size_H>40</Size_H></control>" &
+            "<control><Obj_Name>Extra_Button</Obj_Name><FENRATRA_Desc>Extra</FENRATRA_Desc><Loc_X>5</Loc_X><Loc_Y>6</Loc_Y></control>"
+        Dim f = ShowMain(WriteFiles("127.0.0.9:1", rows))
+
+        Assert.IsTrue(f.Visible)
+        Assert.AreEqual("127.0.0.9:1", f.TextBox_IP_Address.Text)
+        Assert.AreEqual(300, f.NumUpDn_Poll_Interval.Value)
+        Assert.AreEqual("{0:0.0} C", f.TempFormat)
+        Assert.AreEqual("Kettle", f.Device_Name.Text)
+        Assert.AreEqual(New Rectangle(210, 120, 300, 40), f.Device_Name.Bounds)
+        Dim extra As Control = f.FindControlByName("Extra_Button")
+        Assert.IsTrue(TypeOf extra Is Button AndAlso extra.Parent Is f.Tab_Control)
+        Assert.AreEqual("Extra", extra.Text)
+        Assert.AreEqual(New Point(6, 5), extra.Location)
+    End Sub
+
+End Class
