@@ -61,6 +61,10 @@ Partial Public Class GarvoNex
         Next
         '---- End of Parameter Checking --------------------------------------------------------------
 
+        ' Under Mono a synchronous HttpWebRequest waits on pool threads of its own, so the WRequest
+        ' calls started with BeginInvoke starve the pool unless it keeps threads ready.
+        ThreadPool.SetMinThreads(16, 16)
+
         Timer_Msg_Queue.Stop()
         Timer_UI_Update.Stop()
         Timer_Load_Layout.Stop()

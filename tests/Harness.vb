@@ -23,11 +23,20 @@ Public Module Harness
         File.WriteAllText(layout, "<layout>" & FormRow & rows & "</layout>")
         Dim values As New Dictionary(Of String, String) From {
             {"ip", ip}, {"username", ""}, {"password", ""}, {"default_layout", layout},
-            {"refresh_rate", "300"}, {"require_auth", "False"}, {"celcius", "True"}}
+            {"refresh_rate", "300"}, {"require_auth", "False"}, {"celcius", "False"}}
         Dim xml As String = String.Concat(values.Select(Function(v) "<setting><id>" & v.Key & "</id><value>" & v.Value & "</value></setting>"))
         Dim settings As String = Path.Combine(Folder, "config-settings.xml")
         File.WriteAllText(settings, "<settings>" & xml & extraSettings & "</settings>")
         Return settings
+    End Function
+
+    ''' <summary>Starts the controller stand-in on a free loopback port, from the shipped state file.</summary>
+    Public Function StartDevice() As FenratraStandIn.Controller
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Return New FenratraStandIn.Controller("127.0.0.1:" & port, Path.Combine(TestContext.CurrentContext.TestDirectory, "state.json"))
     End Function
 
     ''' <summary>Shows the main form on the given settings file, as the program's start does.</summary>

@@ -16,7 +16,7 @@ Public Class StartTests
         Assert.IsTrue(f.Visible)
         Assert.AreEqual("127.0.0.9:1", f.TextBox_IP_Address.Text)
         Assert.AreEqual(300, f.NumUpDn_Poll_Interval.Value)
-        Assert.AreEqual("{0:0.0} C", f.TempFormat)
+        Assert.AreEqual("{0:0.0} F", f.TempFormat)
         Assert.AreEqual("Kettle", f.Device_Name.Text)
         Assert.AreEqual(New Rectangle(210, 120, 300, 40), f.Device_Name.Bounds)
         Dim extra As Control = f.FindControlByName("Extra_Button")
