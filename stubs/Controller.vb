@@ -10,6 +10,7 @@ Public Class Controller
 
     Public Const FinderPort As Integer = 4111
     Public ReadOnly State As JObject
+    Public ReadOnly Address As String
     Private ReadOnly Listener As New HttpListener
     Private ReadOnly Finder As UdpClient
     Private ReadOnly User As String
@@ -21,6 +22,7 @@ Public Class Controller
                    Optional finderAddress As String = "127.0.0.2")
         State = JObject.Parse(File.ReadAllText(stateFile))
         Me.User = user
+        Me.Address = address
         Me.Password = password
         Listener.Prefixes.Add("http://" & address & "/")
         If user <> "" Then Listener.AuthenticationSchemes = AuthenticationSchemes.Basic
