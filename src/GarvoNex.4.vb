@@ -90,8 +90,8 @@ Partial Public Class GarvoNex
             SplashScreen.Close()
             MsgBox("File [" & sSettings & "] cannot be found." & _
                 vbCrLf & "Please ensure the proper settings file is in the same folder as the FENRATRA-Desktop application.")
-            ' Close does not leave this handler, so the steps below still run.
             Me.Close()
+            Exit Sub
         Else
             Try
                 DebugLog("Attempting to load settings File: " & sSettings)
@@ -116,6 +116,7 @@ Partial Public Class GarvoNex
                 MessageBox.Show("An error has occurred trying to load your settings file." & vbCrLf & _
                                 "Please verify your file exists and is in the proper format.")
                 Me.Close()
+                Exit Sub
             End Try
 
             ' If we have a command line override, skip getting the layout file name
@@ -158,6 +159,7 @@ Partial Public Class GarvoNex
             MsgBox("File [" & sLayoutFile & "] cannot be found." & _
                 vbCrLf & "Please ensure the proper layout file is in the same folder as the FENRATRA-Desktop application.")
             Me.Close()
+            Exit Sub
         Else
 
             Try
@@ -184,6 +186,7 @@ Partial Public Class GarvoNex
                 MessageBox.Show("An error has occurred trying to load your layout file." & vbCrLf & _
                                 "Please verify your file exists and is in the proper format.")
                 Me.Close()
+                Exit Sub
             End Try
 
         End If

@@ -25,4 +25,15 @@ Public Class StartTests
         Assert.AreEqual(New Point(6, 5), extra.Location)
     End Sub
 
+    <Test>
+    Public Sub MissingSettingsFileClosesTheFormWithoutLoadingALayout()
+        WriteFiles("")
+        Dim f = ShowMain(Path.Combine(Folder, "nothere.xml"))
+        Pump(Function() f.IsDisposed OrElse Not f.Visible, 5)
+
+        Assert.AreEqual(1, Dialogs.Count)
+        Assert.IsFalse(f.Visible)
+        Assert.AreEqual(0, f.ds_layout.Tables.Count)
+    End Sub
+
 End Class
