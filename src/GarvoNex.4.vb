@@ -153,6 +153,18 @@ Partial Public Class GarvoNex
         End If
 
 
+        ' Load the controllers file, when there is one
+        If File.Exists(sControllers) Then
+            Try
+                ds_controllers.Reset()
+                ds_controllers.ReadXml(sControllers)
+                dv_controllers = New DataView(ds_controllers.Tables(0))
+                DataGridView_Controllers.DataSource = ds_controllers.Tables(0)
+            Catch ex As Exception
+                DebugLog("Controllers file could not be loaded: " & sControllers)
+            End Try
+        End If
+
         ' Check for Layout File
         If Not File.Exists(sLayoutFile) Then
             SplashScreen.Close()

@@ -36,4 +36,17 @@ Public Class StartTests
         Assert.AreEqual(0, f.ds_layout.Tables.Count)
     End Sub
 
+    <Test>
+    Public Sub ControllersFileFillsTheGridAndReadControllerValue()
+        Dim settings As String = WriteFiles("")
+        Dim controllers As String = Path.Combine(Folder, "units.xml")
+        File.WriteAllText(controllers, "<controllers><controller><unit>1</unit><name>Kettle</name></controller><controller><unit>2</unit><name>Tun</name></controller></controllers>")
+        Global.GarvoNex.My.MyProject.Forms.GarvoNex.sControllers = controllers
+        Dim f = ShowMain(settings)
+
+        Assert.AreEqual("Tun", f.ReadControllerValue("2", "name"))
+        Assert.AreEqual(2, f.DataGridView_Controllers.Rows.Count)
+        Assert.AreEqual("Kettle", f.DataGridView_Controllers.Rows(0).Cells("UnitName").Value)
+    End Sub
+
 End Class
