@@ -10,8 +10,6 @@ Public Class FrmFinder
     ''' </summary>
     Private Const port As Integer = 4111
 
-    Private Const broadcastAddress As String = "255.255.255.255"
-
     Private receivingClient As UdpClient
 
     Private sendingClient As UdpClient
@@ -232,16 +230,15 @@ Public Class FrmFinder
         'Realistically, you can't sendbroadcast message from the same IP and port that you're listening to. 
         'Therefore server and client has to be different application. I tested this by sending a message to 
         'a different machine, and it got received. But the loopback is not working.
+        ' The address is the broadcast_address setting, shipped as 255.255.255.255.
         Dim broadcastEndPoint As IPEndPoint = _
-            New IPEndPoint(IPAddress.Parse(broadcastAddress), port)
+            New IPEndPoint(IPAddress.Parse(GarvoNex.ReadSettingsValue("broadcast_address")), port)
 
-        ' Four characters, two of them above 127, so the exact bytes sent depend on the ANSI code
-        ' page that Chr and Encoding.Default use.
-        Dim data As Byte() = _
-            Encoding.Default.GetBytes(Chr(255) + Chr(&H4) + Chr(&H2) + Chr(251))
+        ' The four discovery bytes FF 04 02 FB, whatever the code page.
+        Dim data As Byte() = New Byte() {&HFF, &H4, &H2, &HFB}
 
-        ' Goes to the limited broadcast address on the listening port. This relies on
-        ' EnableBroadcast having been set in InitializeSender.
+        ' Goes to that address on the listening port. A broadcast relies on EnableBroadcast having
+        ' been set in InitializeSender.
         sendingClient.Send(data, data.Length, broadcastEndPoint)
     End Sub
 

@@ -459,6 +459,7 @@ Partial Public Class GarvoNex
                 Case "refresh_rate" : sValue = "350"
                 Case "require_auth" : sValue = "False"
                 Case "celcius" : sValue = "False"
+                Case "broadcast_address" : sValue = "255.255.255.255"
             End Select
             WriteSettingsValue(id, sValue)
         Else

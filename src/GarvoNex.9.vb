@@ -87,6 +87,12 @@ Partial Public Class GarvoNex
 
     End Sub
 
+    Private Sub Btn_Finder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Finder.Click
+
+        FrmFinder.Show()
+
+    End Sub
+
     ' For dragging a control
     Public Class DragInfo
         Public Property InitialMouseCoords As Point

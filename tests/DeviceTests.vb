@@ -12,7 +12,8 @@ Public Class DeviceTests
     <SetUp>
     Public Sub StartBoth()
         Device = StartDevice()
-        Main = ShowMain(WriteFiles(""))
+        Main = ShowMain(WriteFiles("", "<control><Obj_Name>Btn_Finder</Obj_Name><User_Desc>Run Finder</User_Desc><Visible>True</Visible></control>",
+                                   "<setting><id>broadcast_address</id><value>127.0.0.2</value></setting>"))
         Main.TextBox_IP_Address.Text = Device.Address
     End Sub
 
@@ -166,6 +167,24 @@ Public Class DeviceTests
         Until(Function() Main.Async_Req_Cnt = before - 3)
         Assert.AreEqual("", Main.FENRATRA_Poll_Data)
         Assert.AreEqual("Device_Type", Main.Device_Type.Text)
+    End Sub
+
+    <Test>
+    Public Sub FinderDiscoversTheDevice()
+        Dim printed As New StringWriter
+        Dim console0 As TextWriter = Console.Out
+        Console.SetOut(TextWriter.Synchronized(printed))
+        Try
+            Main.TabControl1.SelectTab(Main.Tab_Setup)
+            Main.Btn_Finder.PerformClick()
+            Dim finder As Global.GarvoNex.FrmFinder = Global.GarvoNex.My.MyProject.Forms.FrmFinder
+            Assert.IsTrue(finder.Visible)
+            finder.Button1.PerformClick()
+            Until(Function() printed.ToString().Contains("received: FENRATRA-462 Stand-in"))
+            finder.Close()
+        Finally
+            Console.SetOut(console0)
+        End Try
     End Sub
 
 End Class
