@@ -434,7 +434,9 @@ Partial Public Class GarvoNex
         Application.DoEvents()
         ' The UI thread sleeps 1.5 seconds while the splash stays up over the shown window.
         System.Threading.Thread.Sleep(1500)
-        SplashScreen.Hide()
+        ' Closed rather than hidden, so About shows a fresh splash: under Mono a form once shown
+        ' modeless comes up disabled when it is later shown as a dialog.
+        SplashScreen.Close()
 
         DebugLog("Load_Layout : End loading objects")
 
