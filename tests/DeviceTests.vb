@@ -110,10 +110,8 @@ Public Class DeviceTests
         Assert.AreEqual("Probe 5", Main.Setpoint_5_Label.Text)
         Assert.AreEqual("Input 6", Main.Din_6_Button.Text)
         Assert.AreEqual("Relay 17", Main.Out_17_Button.Text)
-        Dim settings As New DataSet
-        settings.ReadXml(Main.sSettings)
-        Assert.AreEqual("True", settings.Tables(0).Select("id = 'celcius'")(0)("value"))
-        Assert.AreEqual("True", settings.Tables(0).Select("id = 'require_auth'")(0)("value"))
+        Assert.AreEqual("True", SettingInFile(Main.sSettings, "celcius"))
+        Assert.AreEqual("True", SettingInFile(Main.sSettings, "require_auth"))
         Dim layout As New DataSet
         layout.ReadXml(Main.sLayoutFile)
         Assert.AreEqual("Relay 17", layout.Tables(0).Select("Obj_Name = 'Out_17_Button'")(0)("FENRATRA_Desc"))

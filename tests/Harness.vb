@@ -4,12 +4,16 @@ Imports System.Threading
 
 ''' <summary>
 ''' Shows the program's main form, the My.Forms instance that FrmCustom and the splash reach, on
-''' files that a test writes, pumps its messages, and closes every message box it opens, so that
-''' no test waits on one. The captions of the closed boxes are kept in Dialogs.
+''' files that a test writes, pumps its messages, and answers every dialog it opens, so that no
+''' test waits on one. The captions of the closed boxes are kept in Dialogs.
 ''' </summary>
 Public Module Harness
 
     Public ReadOnly Dialogs As New List(Of String)
+    ''' <summary>Run on each dialog before it is answered: it sets the dialog's fields, as a user would.</summary>
+    Public OnDialog As Action(Of Form)
+    ''' <summary>The caption of the button that answers a message box; with none, the dialog is closed.</summary>
+    Public Answer As String = ""
     Public Folder As String
     Private WithEvents Closer As New Windows.Forms.Timer With {.Interval = 50}
 
@@ -42,12 +46,27 @@ Public Module Harness
     ''' <summary>Shows the main form on the given settings file, as the program's start does.</summary>
     Public Function ShowMain(settings As String) As Global.GarvoNex.GarvoNex
         Dialogs.Clear()
+        OnDialog = Nothing
+        Answer = ""
         Closer.Start()
         Dim f As Global.GarvoNex.GarvoNex = Global.GarvoNex.My.MyProject.Forms.GarvoNex
         f.sSettings = settings
         f.Show()
         Return f
     End Function
+
+    Public Function SettingInFile(settings As String, id As String) As String
+        Dim data As New DataSet
+        data.ReadXml(settings)
+        Return CStr(data.Tables(0).Select("id = '" & id & "'")(0)("value"))
+    End Function
+
+    ''' <summary>Raises one of a control's events, as Windows does for a mouse or a resize.</summary>
+    Public Sub Raise(target As Control, handler As String, e As EventArgs)
+        Dim method = GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If method Is Nothing Then method = GetType(Form).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        method.Invoke(target, {e})
+    End Sub
 
     Public Function Pump(condition As Func(Of Boolean), Optional seconds As Integer = 10) As Boolean
         Dim deadline As Date = Now.AddSeconds(seconds)
@@ -79,7 +98,9 @@ Public Module Harness
         For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
             If open.Modal AndAlso TypeOf open IsNot Global.GarvoNex.SplashScreen Then
                 Dialogs.Add(open.Text)
-                open.Close()
+                OnDialog?.Invoke(open)
+                Dim button As Button = open.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer)
+                If button Is Nothing Then open.Close() Else button.PerformClick()
             End If
         Next
     End Sub
