@@ -9,6 +9,7 @@ Imports Newtonsoft.Json.Linq
 Public Class Controller
 
     Public Const FinderPort As Integer = 4111
+    Public Const FinderAddress As String = "127.0.0.2"
     Public ReadOnly State As JObject
     Public ReadOnly Address As String
     Private ReadOnly Listener As New HttpListener
@@ -18,8 +19,7 @@ Public Class Controller
     Private LastTick As Date = Now
 
     ''' <summary>Serves http://address/ from the state file; with a user name, only to its Basic credentials.</summary>
-    Public Sub New(address As String, stateFile As String, Optional user As String = "", Optional password As String = "",
-                   Optional finderAddress As String = "127.0.0.2")
+    Public Sub New(address As String, stateFile As String, Optional user As String = "", Optional password As String = "")
         State = JObject.Parse(File.ReadAllText(stateFile))
         Me.User = user
         Me.Address = address
@@ -31,7 +31,7 @@ Public Class Controller
 
         Finder = New UdpClient()
         Finder.Client.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, True)
-        Finder.Client.Bind(New IPEndPoint(IPAddress.Parse(finderAddress), FinderPort))
+        Finder.Client.Bind(New IPEndPoint(IPAddress.Parse(FinderAddress), FinderPort))
         Finder.BeginReceive(AddressOf OnDatagram, Nothing)
     End Sub
 

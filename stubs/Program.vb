@@ -8,7 +8,7 @@ Module Program
             Environment.Exit(2)
         End If
         Dim device As New Controller(args(0), args(1), If(args.Length > 2, args(2), ""), If(args.Length > 3, args(3), ""))
-        Console.WriteLine("FENRATRA stand-in on http://" & args(0) & "/ and UDP 127.0.0.2:" & Controller.FinderPort & "; Ctrl+C ends it.")
+        Console.WriteLine("FENRATRA stand-in on http://" & args(0) & "/ and UDP " & Controller.FinderAddress & ":" & Controller.FinderPort & "; Ctrl+C ends it.")
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 

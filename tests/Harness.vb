@@ -63,9 +63,7 @@ Public Module Harness
 
     ''' <summary>Raises one of a control's events, as Windows does for a mouse or a resize.</summary>
     Public Sub Raise(target As Control, handler As String, e As EventArgs)
-        Dim method = GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        If method Is Nothing Then method = GetType(Form).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        method.Invoke(target, {e})
+        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
     Public Function Pump(condition As Func(Of Boolean), Optional seconds As Integer = 10) As Boolean
