@@ -169,9 +169,12 @@ Public Class FrmCustom
                     If ctl.BackgroundImage IsNot Nothing Then ctl.BackgroundImage.Dispose()
                     ctl.BackgroundImage = Nothing
                 Else
-                    ' Image.FromFile keeps the file open until the image is disposed. If loading
-                    ' throws, the control keeps its previous image.
-                    ctl.BackgroundImage = Image.FromFile(TB_ImageFile.Text)
+                    ' Image.FromFile keeps the file open until the image is disposed, so the old
+                    ' image is disposed once the new one has loaded. If loading throws, the control
+                    ' keeps its previous image. A bare name is found beside the executable.
+                    Dim img As Image = Image.FromFile(System.IO.Path.Combine(My.Application.Info.DirectoryPath, TB_ImageFile.Text))
+                    If ctl.BackgroundImage IsNot Nothing Then ctl.BackgroundImage.Dispose()
+                    ctl.BackgroundImage = img
                 End If
             Catch ex As Exception
                 MsgBox("Unable to load specified image: " & TB_ImageFile.Text)
@@ -205,8 +208,9 @@ Public Class FrmCustom
 
             If System.IO.Path.GetFileName(OpenFileDialogImage.FileName) <> "" Then
 
-                ' Only the file name is shown in the box, without its folder.
-                TB_ImageFile.Text = System.IO.Path.GetFileName(OpenFileDialogImage.FileName)
+                ' A file beside the executable is shown by its name alone, any other by its full path.
+                TB_ImageFile.Text = OpenFileDialogImage.FileName
+                If System.IO.Path.GetDirectoryName(OpenFileDialogImage.FileName) = My.Application.Info.DirectoryPath Then TB_ImageFile.Text = System.IO.Path.GetFileName(OpenFileDialogImage.FileName)
 
                 Dim filepath As String = ""
                 ' Path.Combine returns the second path unchanged when it is rooted, so a full path
@@ -216,8 +220,11 @@ Public Class FrmCustom
 
                 If System.IO.File.Exists(filepath) = True Then
                     Try
-                        ctl.BackgroundImage = Image.FromFile(filepath)
+                        Dim img As Image = Image.FromFile(filepath)
+                        If ctl.BackgroundImage IsNot Nothing Then ctl.BackgroundImage.Dispose()
+                        ctl.BackgroundImage = img
                     Catch ex As Exception
+                        MsgBox("Unable to load specified image: " & filepath)
                     End Try
                 End If
 

@@ -224,6 +224,7 @@ Public Class FrmFinder
         ' Closing completes the pending BeginReceive, so UDPRecv runs one last time with
         ' EndReceive throwing ObjectDisposedException and bytesRec left empty.
         dgClient.Close()
+        sendingClient.Close()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

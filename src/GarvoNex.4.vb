@@ -306,11 +306,8 @@ Partial Public Class GarvoNex
 
                     ' Strip out any ampersand that may be used for Alt key functionality
                     If sFENRATRA_Desc.IndexOf("&") <> -1 Then
-                        ' Mid is 1-based and IndexOf is 0-based. For "Mash &Boil", IndexOf is 5
-                        ' and Mid(s, 1, 4) gives "Mash", so everything from the ampersand on is
-                        ' dropped. An ampersand in the first position gives a length of -1, which
-                        ' Mid rejects, and the Catch below then skips this row.
-                        sFENRATRA_Desc = Mid(sFENRATRA_Desc, 1, sFENRATRA_Desc.IndexOf("&") - 1)
+                        ' Only the ampersands go: "Mash &Boil" becomes "Mash Boil".
+                        sFENRATRA_Desc = sFENRATRA_Desc.Replace("&", "")
                     End If
 
                     ' Check for User_Desc
@@ -466,7 +463,7 @@ Partial Public Class GarvoNex
             WriteSettingsValue(id, sValue)
         Else
             ' Return a pointer to the settings data row for the edit template window
-            If Not Convert.IsDBNull(dv_settings(X)("id")) Then
+            If Not Convert.IsDBNull(dv_settings(X)("value")) Then
                 sValue = CStr(dv_settings(X)("value"))
             End If
         End If

@@ -421,7 +421,9 @@ Partial Public Class GarvoNex
             Dim yn As DialogResult = MessageBox.Show("Do you want to save your customizations?" & vbNewLine & "(Not saving will force an application restart to reload your data.)",
                                      "Save Customizations", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If yn = Windows.Forms.DialogResult.Yes Then
-                ' Writes ds_layout over sLayoutFile.
+                ' The selected control's last edits go into ds_layout, which is then written over
+                ' sLayoutFile.
+                Save_Custom_Data(SelectedControl)
                 Save_Layout_XML()
             ElseIf yn = Windows.Forms.DialogResult.No Then
                 'Flag an immediate restart and cause a Timer event with "*Restart*" text

@@ -22,10 +22,10 @@ Partial Public Class GarvoNex
         For i = 0 To dv_layout.Count - 1
             If Not IsDBNull(dv_layout(i).Item("Zorder")) Then
                 zOrder = dv_layout(i).Item("Zorder")
-                If Not IsDBNull(CStr(dv_layout(i).Item("Obj_Name"))) Then
+                If Not IsDBNull(dv_layout(i).Item("Obj_Name")) Then
                     objname = CStr(dv_layout(i).Item("Obj_Name"))
                     ctrl = FindControlByName(objname)
-                    Tab_Control.Controls.SetChildIndex(ctrl, zOrder)
+                    If ctrl IsNot Nothing Then Tab_Control.Controls.SetChildIndex(ctrl, zOrder)
                 End If
             End If
         Next
@@ -51,8 +51,8 @@ Partial Public Class GarvoNex
         Open_XML_Layout.CheckPathExists = True
         Open_XML_Layout.Filter = "XML Layout files (config-layout*.xml)|config-layout*.xml"
         Open_XML_Layout.DefaultExt = "XML,xml"
-        ' Cancelling leaves FileName empty, so the check below changes nothing.
-        Open_XML_Layout.ShowDialog()
+        ' Cancelling changes nothing, even when FileName still holds an earlier pick.
+        If Open_XML_Layout.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         sTmp = System.IO.Path.GetFileName(Open_XML_Layout.FileName) 'Returns only File name and extention removes path
 

@@ -8,6 +8,8 @@ Imports System.Security.Cryptography
 Partial Class GarvoNex
     Inherits System.Windows.Forms.Form
 
+    Private ReadOnly CommsLogLock As New Object
+
     ''' <summary>
     ''' Completion callback for an asynchronous WRequestDelegate call. The returned string holds a
     ''' request path, a "*", then the JSON body, and the path decides which values are saved.
@@ -42,10 +44,10 @@ Partial Class GarvoNex
         ' VB strings have no escape sequences, so this removes the two characters backslash and b,
         ' not a backspace.
         data_received = data_received.Replace("\b", "")
-        ' Every occurrence of null is quoted, so a JSON null becomes the string "null", and
-        ' ToString below returns that text, which is what gets saved. The match is plain text, so
-        ' it also applies inside string values.
-        data_received = data_received.Replace("null", Chr(34) & "null" & Chr(34))
+        ' Every JSON null is quoted, so it becomes the string "null", and ToString below returns
+        ' that text, which is what gets saved. String values are matched whole and kept as they are.
+        data_received = System.Text.RegularExpressions.Regex.Replace(data_received, """(?:[^""\\]|\\.)*""|\bnull\b",
+            Function(m) If(m.Value = "null", Chr(34) & "null" & Chr(34), m.Value))
 
         '--- determine the path returned ---
         path_index = data_received.IndexOf("*")
@@ -105,10 +107,13 @@ Partial Class GarvoNex
                 ' Append mode creates the file on first use. The line written is the reply after
                 ' the edits above, not the text exactly as received, and only for replies that
                 ' parsed.
-                Using outputFile As New StreamWriter(myfile, True)
-                    outputFile.WriteLine(data_received)
-                    outputFile.Close()
-                End Using
+                ' Replies complete on different pool threads, so one writer at a time opens the file.
+                SyncLock CommsLogLock
+                    Using outputFile As New StreamWriter(myfile, True)
+                        outputFile.WriteLine(data_received)
+                        outputFile.Close()
+                    End Using
+                End SyncLock
             End If
 
             ' fill specific variables 

@@ -55,16 +55,20 @@ Public Class SetupTests
             File.Copy(Path.Combine(Folder, "config-layout.xml"), Path.Combine(Folder, name))
         Next
 
-        OnDialog = Sub(d) f.Open_XML_Layout.FileName = Path.Combine(Folder, "config-layout-2.xml")
-        Answer = "Yes"
+        ' The file dialog gets the name typed in and Open, the question after it the reply.
+        Dim chosen As String = "config-layout-2.xml", reply As String = "Yes"
+        OnDialog = Sub(d)
+                       Answer = If(d.Text = "Open", "Open", reply)
+                       If d.Text = "Open" Then d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Path.Combine(Folder, chosen)
+                   End Sub
         f.Btn_XML_File.PerformClick()
         Assert.AreEqual("config-layout-2.xml", f.TB_XML_File.Text)
         Assert.AreEqual("config-layout-2.xml", SettingInFile(f.sSettings, "default_layout"))
         Assert.AreEqual("*Restart*", f.ListBox_Msg_Queue.Items(0))
 
         f.ListBox_Msg_Queue.Items.Clear()
-        OnDialog = Sub(d) f.Open_XML_Layout.FileName = Path.Combine(Folder, "config-layout-3.xml")
-        Answer = "No"
+        chosen = "config-layout-3.xml"
+        reply = "No"
         f.Btn_XML_File.PerformClick()
         Assert.AreEqual("config-layout-2.xml", f.TB_XML_File.Text)
         Assert.AreEqual("config-layout-2.xml", SettingInFile(f.sSettings, "default_layout"))
@@ -149,7 +153,7 @@ Public Class SetupTests
     End Sub
 
     <Test>
-    Public Sub ClosingTheDialogSavesTheLayoutOnYesAndRestartsOnNo()
+    Public Sub EndingCustomizationSavesTheLayoutOnYesAndRestartsOnNo()
         Dim settings As String = WriteFiles("")
         Dim f = ShowMain(settings)
         f.Timer_Msg_Queue.Stop()
@@ -159,7 +163,7 @@ Public Class SetupTests
         custom.TB_User_Description.Text = "Kettle"
         custom.TB_Obj_Loc_X.Value = 40
         Answer = "Yes"
-        custom.Close()
+        f.CB_EnableObjectCustomization.Checked = False
         Assert.IsFalse(custom.Visible)
         Assert.IsFalse(f.CB_EnableObjectCustomization.Checked)
         Assert.AreEqual(0, f.ListBox_Msg_Queue.Items.Count)

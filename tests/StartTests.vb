@@ -10,7 +10,7 @@ Public Class StartTests
     Public Sub ShownFormLoadsSettingsAndLaysOutItsControls()
         Dim rows As String =
             "<control><Obj_Name>Device_Name</Obj_Name><User_Desc>Kettle</User_Desc><Loc_X>120</Loc_X><Loc_Y>210</Loc_Y><Size_W>300</Size_W><Size_H>40</Size_H></control>" &
-            "<control><Obj_Name>Extra_Button</Obj_Name><FENRATRA_Desc>Extra</FENRATRA_Desc><Loc_X>5</Loc_X><Loc_Y>6</Loc_Y></control>"
+            "<control><Obj_Name>Extra_Button</Obj_Name><FENRATRA_Desc>&amp;Extra</FENRATRA_Desc><Loc_X>5</Loc_X><Loc_Y>6</Loc_Y></control>"
         Dim f = ShowMain(WriteFiles("127.0.0.9:1", rows))
 
         Assert.IsTrue(f.Visible)
@@ -25,12 +25,19 @@ Public Class StartTests
         Assert.AreEqual(New Point(6, 5), extra.Location)
     End Sub
 
-    <Test>
-    Public Sub MissingSettingsFileClosesTheFormWithoutLoadingALayout()
+    <TestCase(""), TestCase("<settings><setting>")>
+    Public Sub MissingOrMalformedSettingsFileClosesTheFormWithoutLoadingALayout(content As String)
         WriteFiles("")
-        Dim f = ShowMain(Path.Combine(Folder, "nothere.xml"))
+        Dim settings As String = Path.Combine(Folder, "other.xml")
+        If content <> "" Then File.WriteAllText(settings, content)
+        Dim thrown As Exception = Nothing
+        Dim record As Threading.ThreadExceptionEventHandler = Sub(s, e) thrown = e.Exception
+        AddHandler Application.ThreadException, record
+        Dim f = ShowMain(settings)
         Pump(Function() f.IsDisposed OrElse Not f.Visible, 5)
+        RemoveHandler Application.ThreadException, record
 
+        Assert.IsNull(thrown)
         Assert.AreEqual(1, Dialogs.Count)
         Assert.IsFalse(f.Visible)
         Assert.AreEqual(0, f.ds_layout.Tables.Count)
