@@ -209,8 +209,8 @@ Public Class FrmCustom
             If System.IO.Path.GetFileName(OpenFileDialogImage.FileName) <> "" Then
 
                 ' A file beside the executable is shown by its name alone, any other by its full path.
-                TB_ImageFile.Text = OpenFileDialogImage.FileName
-                If System.IO.Path.GetDirectoryName(OpenFileDialogImage.FileName) = My.Application.Info.DirectoryPath Then TB_ImageFile.Text = System.IO.Path.GetFileName(OpenFileDialogImage.FileName)
+                TB_ImageFile.Text = If(System.IO.Path.GetDirectoryName(OpenFileDialogImage.FileName) = My.Application.Info.DirectoryPath,
+                                       System.IO.Path.GetFileName(OpenFileDialogImage.FileName), OpenFileDialogImage.FileName)
 
                 Dim filepath As String = ""
                 ' Path.Combine returns the second path unchanged when it is rooted, so a full path
