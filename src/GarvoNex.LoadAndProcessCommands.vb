@@ -406,7 +406,7 @@ Partial Public Class GarvoNex
 
         Dim _Path As String = Reflection.Assembly.GetExecutingAssembly().Location
         Dim _Version = FileVersionInfo.GetVersionInfo(_Path)
-        Me.Text = "FENRATRA Desktop, V " & _Version.FileVersion.ToString
+        Me.Text = "FENRATRA Desktop, V " & _Version.FileVersion
 
         ' Sort the list of items & configure some FrmCustom settings 
         '----------------------------------------------------------------------------------------
@@ -475,14 +475,11 @@ Partial Public Class GarvoNex
     ' Write values to the settings file
     '--------------------------------------------------------------------------------------------------------
     Private Sub WriteSettingsValue(ByVal id As String, ByVal value As String)
-        Dim sValue As String
         Dim X As Integer
 
         ' While FirstLoad is True, nothing is changed in the settings table and nothing is saved,
         ' so defaults returned during loading stay in memory only.
         If FirstLoad Then Exit Sub
-
-        sValue = ""
 
         ' Get the unit from the lookup table
         dv_settings.Sort = "id"
@@ -534,10 +531,7 @@ Partial Public Class GarvoNex
     ' Write values to the controllers file
     Private Sub WriteControllerValue(ByVal id As String, ByVal value As String)
 
-        Dim sValue As String
         Dim X As Integer
-
-        sValue = ""
 
         ' Get the unit from the lookup table
         dv_controllers.Sort = "id"
@@ -588,7 +582,6 @@ Partial Public Class GarvoNex
         sURL = "HTTP://" & Trim(TextBox_IP_Address.Text)
 
         Try
-            hwrequest = Nothing
             hwrequest = CType(WebRequest.Create(sURL & URL), HttpWebRequest)
 
             If method = "GET" Then
@@ -620,8 +613,6 @@ Partial Public Class GarvoNex
 
                 hwrequest.Credentials = New NetworkCredential(TextBox_Username.Text, TextBox_Password.Text)
                 hwrequest.ProtocolVersion = HttpVersion.Version10
-
-                POSTdata = POSTdata
 
                 ' ASCII turns any non-ASCII character into "?". The JSON built by the click
                 ' handlers is plain ASCII.
@@ -667,9 +658,7 @@ Partial Public Class GarvoNex
         Dim process_num As String
         Dim cmd As String
         Dim data As String
-        Dim process_running As Boolean
 
-        ' Condition I
         ' If the custom object checkbox is enabled, leave the contents of the previous selection and
         ' move on to the next one.  Do not send any changes to the FENRATRA-462.
         If CB_EnableObjectCustomization.Checked Then
@@ -685,26 +674,21 @@ Partial Public Class GarvoNex
         '--------------------------------------------------------------------------------------------------------
         process_num = BTN.Name.Chars(8)
 
-        ' Get the status from the object Accessible Name
-        '--------------------------------------------------------------------------------------------------------
-        process_running = IIf(BTN.AccessibleName.IndexOf("Running") = -1, False, True)
-
         ' Build the communications stream
         '--------------------------------------------------------------------------------------------------------
-        cmd = "/api/process/" & process_num.ToString
-        data = ""
+        cmd = "/api/process/" & process_num
 
-        ' Switch the value of process_running to running or not
+        ' Switch the process to running or not
         If BTN.TabIndex = 0 Then
             ' Change to running
             data = "{""running"": true}"
             BTN.AccessibleName = BTN.Name & ", Running"
-            SetStatusBarCenter("Process #" & process_num.ToString & " has been requested to START.")
+            SetStatusBarCenter("Process #" & process_num & " has been requested to START.")
         Else
             ' Change to paused
             data = "{""running"": false}"
             BTN.AccessibleName = BTN.Name & ", Stopped"
-            SetStatusBarCenter("Process #" & process_num.ToString & " has been requested to STOP.")
+            SetStatusBarCenter("Process #" & process_num & " has been requested to STOP.")
         End If
 
         DebugLog("Process Request: URL=" & cmd & ",  data=" & data)
@@ -731,9 +715,7 @@ Partial Public Class GarvoNex
         Dim cmd As String
         Dim data As String
         Dim process_num As String
-        Dim process_paused As Boolean
 
-        ' Condition I
         ' If the custom object checkbox is enabled, leave the contents of the previous selection and
         ' move on to the next one.  Do not send any changes to the FENRATRA-462.
         If CB_EnableObjectCustomization.Checked Then
@@ -747,29 +729,21 @@ Partial Public Class GarvoNex
         '--------------------------------------------------------------------------------------------------------
         process_num = BTN.Name.Chars(8)
 
-        ' Get the status from the object Accessible Name
-        '--------------------------------------------------------------------------------------------------------
-        process_paused = IIf(BTN.AccessibleName.IndexOf("Paused") = -1, False, True)
-
         ' Build the communications stream
         '--------------------------------------------------------------------------------------------------------
-        cmd = "/api/process/" & process_num.ToString
-        data = ""
+        cmd = "/api/process/" & process_num
 
-        ' Select a text string based on whether the process is paused or not
-        process_num = BTN.Name.Chars(8)
-
-        ' Switch the value of process_paused to paused or not
+        ' Switch the process to paused or not
         If BTN.TabIndex = 0 Then
             ' Change to paused
             data = "{""paused"": true}"
             BTN.AccessibleName = BTN.Name & ", Paused"
-            SetStatusBarCenter("Process #" & process_num.ToString & " has been requested to PAUSE.")
+            SetStatusBarCenter("Process #" & process_num & " has been requested to PAUSE.")
         Else
             ' Change to resume process (run)
             data = "{""paused"": false}"
             BTN.AccessibleName = BTN.Name & ", Resume"
-            SetStatusBarCenter("Process #" & process_num.ToString & " has been requested to RESUME.")
+            SetStatusBarCenter("Process #" & process_num & " has been requested to RESUME.")
         End If
 
         DebugLog("Process Request: URL=" & cmd & ",  data=" & data)
@@ -800,7 +774,6 @@ Partial Public Class GarvoNex
         Dim process_num As String
         Dim state_num As String
 
-        ' Condition I
         ' If the custom object checkbox is enabled, leave the contents of the previous selection and
         ' move on to the next one.  Do not send any changes to the FENRATRA-462.
         If CB_EnableObjectCustomization.Checked Then
@@ -817,15 +790,15 @@ Partial Public Class GarvoNex
         state_num = BTN.Name.Chars(16)
 
         ' Build the communications stream
-        cmd = "/api/process/" & process_num.ToString
+        cmd = "/api/process/" & process_num
         ' The payload is plain string concatenation, so state_num must be a single digit to form
         ' valid JSON.
-        data = "{""current_state"":" & state_num.ToString & "}"
+        data = "{""current_state"":" & state_num & "}"
 
         ' Change focus to the device name so we can see the highlighted selection
         Device_Name.Select()
 
-        SetStatusBarCenter("Process #" & process_num.ToString & " has been requested to go to State #" & state_num.ToString & ".")
+        SetStatusBarCenter("Process #" & process_num & " has been requested to go to State #" & state_num & ".")
 
         DebugLog("State Request: URL=" & cmd & ",  data=" & data)
 
