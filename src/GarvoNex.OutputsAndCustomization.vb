@@ -114,7 +114,7 @@ Partial Public Class GarvoNex
         'Controller TIME returns incrementing time in 1/10 seconds.
         'This translates to the total 1/10 seconds since the FENRATRA has been powered on and operational.
         Dim fTime As Double, ts As TimeSpan
-        Dim iHours As String
+        Dim sHours As String
 
         ' sTime is in tenths of a second, e.g. "36615" gives 3661.5 s and prints "01:01:01"; the
         ' leftover tenth is dropped. Non-numeric text or values beyond Int32 make CInt throw.
@@ -123,10 +123,10 @@ Partial Public Class GarvoNex
         ts = TimeSpan.FromSeconds(fTime)
         ' Hours are built from Days * 24 + Hours so runs past one day keep counting instead of
         ' wrapping, e.g. 900000 tenths = 90000 s gives "25:00:00".
-        iHours = CStr(ts.Days * 24 + ts.Hours).ToString.PadLeft(2, "0")
-        Dim iMinutes As String = ts.Minutes.ToString.PadLeft(2, "0")
-        Dim iSeconds As String = ts.Seconds.ToString.PadLeft(2, "0")
-        Get_FENRATRA_Time = iHours & ":" & iMinutes & ":" & iSeconds
+        sHours = CStr(ts.Days * 24 + ts.Hours).PadLeft(2, "0")
+        Dim sMinutes As String = ts.Minutes.ToString.PadLeft(2, "0")
+        Dim sSeconds As String = ts.Seconds.ToString.PadLeft(2, "0")
+        Get_FENRATRA_Time = sHours & ":" & sMinutes & ":" & sSeconds
     End Function
 
     Private Sub SetControlText(ctl As Control, Txt As String)
@@ -309,8 +309,7 @@ Partial Public Class GarvoNex
         FrmCustom.TB_Backcolor.Text = IIf(Convert.IsDBNull(dv_layout(i_array)("Backcolor")) = True, "", dv_layout(i_array)("Backcolor"))
         FrmCustom.TB_Font.Text = IIf(Convert.IsDBNull(dv_layout(i_array)("Font")) = True, "", dv_layout(i_array)("Font"))
         FrmCustom.TB_ImageFile.Text = IIf(Convert.IsDBNull(dv_layout(i_array)("ImageFile")) = True, "", dv_layout(i_array)("ImageFile"))
-        Dim VisText As String = IIf(Convert.IsDBNull(dv_layout(i_array)("Visible")) = True, "True", dv_layout(i_array)("Visible"))
-        FrmCustom.CB_Visibility.Text = VisText
+        FrmCustom.CB_Visibility.Text = IIf(Convert.IsDBNull(dv_layout(i_array)("Visible")) = True, "True", dv_layout(i_array)("Visible"))
         Disable_FrmCustom_Events = False
 
     End Sub
@@ -438,7 +437,6 @@ Partial Public Class GarvoNex
         '        </Setting>
 
         Dim fontString As String = sFont.Substring(1, sFont.Length - 2)
-        fontString = Replace(fontString, ",", ",")
         fontString = Replace(fontString, "Font:", vbNullString)
         Dim fArgs As String() = Split(fontString, ",")
         Dim fName As String = ""
@@ -460,11 +458,11 @@ Partial Public Class GarvoNex
                 ElseIf fParam(0) = "Size" Then
                     fSize = fParam(1)
                 ElseIf fParam(0) = "Units" Then
-                    fUnit = CSng(fParam(1))
+                    fUnit = CInt(fParam(1))
                 ElseIf fParam(0) = "GdiCharSet" Then
-                    fGCS = CType(CByte(fParam(1)), String)
+                    fGCS = CByte(fParam(1))
                 ElseIf fParam(0) = "GdiVerticalFont" Then
-                    fGVF = CType(CBool(fParam(1)), String)
+                    fGVF = CBool(fParam(1))
                 End If
             End If
         Next
@@ -492,14 +490,8 @@ Partial Public Class GarvoNex
         If ctls Is Nothing OrElse ctls.Length = 0 Then
             Return Nothing
         Else
-            ' When several controls share the name, the first match is returned. Nothing is
-            ' returned when there is no match.
-            Dim ctl As Control = ctls(0)
-            If ctl IsNot Nothing Then
-                Return ctl
-            Else
-                Return Nothing
-            End If
+            ' When several controls share the name, the first match is returned.
+            Return ctls(0)
         End If
     End Function
 
