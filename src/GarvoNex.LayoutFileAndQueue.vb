@@ -1,4 +1,3 @@
-Imports GarvoNex.BACnet
 Imports System.Text.RegularExpressions.Regex
 Imports System.Threading.Thread
 Imports System.IO
@@ -57,7 +56,7 @@ Partial Public Class GarvoNex
         sTmp = System.IO.Path.GetFileName(Open_XML_Layout.FileName) 'Returns only File name and extention removes path
 
         If sTmp <> "" Then  'only update field if string is not empty
-            TB_XML_File.Text = System.IO.Path.GetFileName(Open_XML_Layout.FileName) 'Returns only File name and extention removes path
+            TB_XML_File.Text = sTmp
             result = MessageBox.Show("Restart FENRATRA Desktop with your selected layout file?", "Load Layout File", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
             Select Case result
@@ -78,7 +77,7 @@ Partial Public Class GarvoNex
     End Sub
 
     Public Sub Save_ConfigData(ByVal ObjName As String, ByVal ObjText As String)
-        'Save control data names and descriptions from BACnet to Objects and Data Table
+        'Save control data names and descriptions from the FENRATRA to Objects and Data Table
         Dim ctrl As Control
         ctrl = FindControlByName(ObjName)
 
@@ -189,15 +188,15 @@ Partial Public Class GarvoNex
             ' The queued-command interval is the poll setting plus 250 ms on Win32NT and plus 500
             ' ms elsewhere. For example, a 750 setting gives 1000 or 1250.
             If sPlatform = "Win32NT" Then       'Determine which Operating System
-                Timer_Msg_Queue.Interval = CDbl(NumUpDn_Poll_Interval.Value + 250) 'Queue is flushing quickly, wait a while before trying again (1000 = 1 sec)
+                Timer_Msg_Queue.Interval = NumUpDn_Poll_Interval.Value + 250 'Queue is flushing quickly, wait a while before trying again (1000 = 1 sec)
             Else
-                Timer_Msg_Queue.Interval = CDbl(NumUpDn_Poll_Interval.Value + 500) 'Queue is flushing quickly, wait a while before trying again (1500 = 1.5 sec)
+                Timer_Msg_Queue.Interval = NumUpDn_Poll_Interval.Value + 500 'Queue is flushing quickly, wait a while before trying again (1500 = 1.5 sec)
             End If
         Else
             ' An empty queue falls back to a poll at the plain interval, so the controller is
             ' polled whenever no other command is waiting.
             sCmd = "/api/poll"  'return timer to normal when poll is the only message getting through
-            Timer_Msg_Queue.Interval = CDbl(NumUpDn_Poll_Interval.Value)
+            Timer_Msg_Queue.Interval = NumUpDn_Poll_Interval.Value
         End If
 
 
