@@ -27,14 +27,8 @@ Partial Class GarvoNex
         ' and EndInvoke has to be called on that same delegate with this result.
         Dim mc As WRequestDelegate = CType(r.AsyncDelegate, WRequestDelegate)
 
-        data_received = "False"
-        ' EndInvoke rethrows any exception raised by the request, and the "False" assigned above
-        ' is then never used.
+        ' EndInvoke rethrows any exception raised by the request.
         data_received = mc.EndInvoke(result)
-        path_received = "False"
-        return_data = "False"
-
-        path_index = -1
 
         ' This is decremented before any early exit, so every reply that EndInvoke returns lowers
         ' the count, including replies that are later dropped. If EndInvoke throws, this line is
@@ -81,7 +75,7 @@ Partial Class GarvoNex
                 DebugLog("* Fixed /timer*: " & path_received & " * " & return_data)
             End If
 
-            Dim Json_data As New JObject()
+            Dim Json_data As JObject
             Try
                 ' This Try covers only parsing. A key or index missing in the cases below throws
                 ' outside it. A reply that fails to parse is not written to the comms log and no
@@ -95,14 +89,7 @@ Partial Class GarvoNex
 
             ' log incoming commands if desired
             If CommsLogging = True Then
-                Dim CurDir As String
-                Dim myfile As String
-                Dim file_exists As Boolean
-
-                CurDir = My.Application.Info.DirectoryPath
-                myfile = Path.Combine(CurDir, "commslog.txt")
-
-                file_exists = System.IO.File.Exists(myfile)
+                Dim myfile As String = Path.Combine(sAppPath, "commslog.txt")
 
                 ' Append mode creates the file on first use. The line written is the reply after
                 ' the edits above, not the text exactly as received, and only for replies that
@@ -111,7 +98,6 @@ Partial Class GarvoNex
                 SyncLock CommsLogLock
                     Using outputFile As New StreamWriter(myfile, True)
                         outputFile.WriteLine(data_received)
-                        outputFile.Close()
                     End Using
                 End SyncLock
             End If
