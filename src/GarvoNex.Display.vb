@@ -536,25 +536,23 @@ Partial Public Class GarvoNex
             End If
 
             ' save data
-            Save_Din_Data = FENRATRA_JSON("din").ToString
-            ' Together with the din snapshot just above, these must come from the same ToString
-            ' calls as the comparison strings near the top. If the formatting differed, every
-            ' section would look changed and be redrawn on every pass. They are written only after
-            ' all drawing has succeeded, so an exception earlier leaves the old snapshots in place
+            Save_Din_Data = FENRATRA_Din
+            ' The snapshots are the comparison strings from the top, written only after all
+            ' drawing has succeeded, so an exception earlier leaves the old snapshots in place
             ' and the next good payload redraws whatever differs from them.
-            Save_Output_Data = FENRATRA_JSON("output").ToString
-            Save_Temp_Data = FENRATRA_JSON("temp").ToString
-            Save_SetP_Data = FENRATRA_JSON("setpoint").ToString
+            Save_Output_Data = FENRATRA_Output
+            Save_Temp_Data = FENRATRA_Temp
+            Save_SetP_Data = FENRATRA_SetP
             ' There is one snapshot per process, so a change in one process redraws only that
             ' process's block.
-            Save_Proc0_Data = FENRATRA_JSON("process").Item(0).ToString
-            Save_Proc1_Data = FENRATRA_JSON("process").Item(1).ToString
-            Save_Proc2_Data = FENRATRA_JSON("process").Item(2).ToString
-            Save_Proc3_Data = FENRATRA_JSON("process").Item(3).ToString
-            Save_Proc4_Data = FENRATRA_JSON("process").Item(4).ToString
-            Save_Proc5_Data = FENRATRA_JSON("process").Item(5).ToString
-            Save_Proc6_Data = FENRATRA_JSON("process").Item(6).ToString
-            Save_Proc7_Data = FENRATRA_JSON("process").Item(7).ToString
+            Save_Proc0_Data = FENRATRA_Proc0
+            Save_Proc1_Data = FENRATRA_Proc1
+            Save_Proc2_Data = FENRATRA_Proc2
+            Save_Proc3_Data = FENRATRA_Proc3
+            Save_Proc4_Data = FENRATRA_Proc4
+            Save_Proc5_Data = FENRATRA_Proc5
+            Save_Proc6_Data = FENRATRA_Proc6
+            Save_Proc7_Data = FENRATRA_Proc7
 
         Catch ex As Exception
 
