@@ -43,7 +43,7 @@ Partial Class FrmCustom
         Me.TB_Forecolor = New System.Windows.Forms.TextBox()
         Me.TB_Backcolor = New System.Windows.Forms.TextBox()
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
-        Me.ButtonBtn_GetForecolor = New System.Windows.Forms.Button()
+        Me.Btn_GetForecolor = New System.Windows.Forms.Button()
         Me.Btn_GetBackcolor = New System.Windows.Forms.Button()
         Me.CB_Visibility = New System.Windows.Forms.ComboBox()
         Me.Label9 = New System.Windows.Forms.Label()
@@ -247,14 +247,14 @@ Partial Class FrmCustom
         Me.ColorDialog1.FullOpen = true
         Me.ColorDialog1.SolidColorOnly = true
         '
-        'ButtonBtn_GetForecolor
+        'Btn_GetForecolor
         '
-        Me.ButtonBtn_GetForecolor.Location = New System.Drawing.Point(256, 222)
-        Me.ButtonBtn_GetForecolor.Name = "ButtonBtn_GetForecolor"
-        Me.ButtonBtn_GetForecolor.Size = New System.Drawing.Size(20, 20)
-        Me.ButtonBtn_GetForecolor.TabIndex = 63
-        Me.ButtonBtn_GetForecolor.Text = "T"
-        Me.ButtonBtn_GetForecolor.UseVisualStyleBackColor = true
+        Me.Btn_GetForecolor.Location = New System.Drawing.Point(256, 222)
+        Me.Btn_GetForecolor.Name = "Btn_GetForecolor"
+        Me.Btn_GetForecolor.Size = New System.Drawing.Size(20, 20)
+        Me.Btn_GetForecolor.TabIndex = 63
+        Me.Btn_GetForecolor.Text = "T"
+        Me.Btn_GetForecolor.UseVisualStyleBackColor = true
         '
         'Btn_GetBackcolor
         '
@@ -405,7 +405,7 @@ Partial Class FrmCustom
         Me.Controls.Add(Me.Label9)
         Me.Controls.Add(Me.CB_Visibility)
         Me.Controls.Add(Me.Btn_GetBackcolor)
-        Me.Controls.Add(Me.ButtonBtn_GetForecolor)
+        Me.Controls.Add(Me.Btn_GetForecolor)
         Me.Controls.Add(Me.TB_Backcolor)
         Me.Controls.Add(Me.TB_Forecolor)
         Me.Controls.Add(Me.Label8)
@@ -462,7 +462,7 @@ End Sub
     Friend WithEvents TB_Forecolor As System.Windows.Forms.TextBox
     Friend WithEvents TB_Backcolor As System.Windows.Forms.TextBox
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
-    Friend WithEvents ButtonBtn_GetForecolor As System.Windows.Forms.Button
+    Friend WithEvents Btn_GetForecolor As System.Windows.Forms.Button
     Friend WithEvents Btn_GetBackcolor As System.Windows.Forms.Button
     Friend WithEvents CB_Visibility As System.Windows.Forms.ComboBox
     Friend WithEvents Label9 As System.Windows.Forms.Label

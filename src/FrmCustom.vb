@@ -20,13 +20,9 @@ Public Class FrmCustom
 
         Dim ctl As Control = GarvoNex.FindControlByName(CB_Obj_Name.Text)
         If ctl IsNot Nothing Then
-            Try
-                GarvoNex.SelectedControl = ctl
-                GarvoNex.Load_Custom_Data(ctl)
-                CB_Visibility.Text = IIf(ctl.Visible = True, "True", "False")
-                If ctl.Visible = True Then CB_Visibility.Text = "True"
-            Finally
-            End Try
+            GarvoNex.SelectedControl = ctl
+            GarvoNex.Load_Custom_Data(ctl)
+            CB_Visibility.Text = IIf(ctl.Visible = True, "True", "False")
         End If
     End Sub
 
@@ -91,10 +87,8 @@ Public Class FrmCustom
         If ctl IsNot Nothing Then ctl.SendToBack()
     End Sub
 
-    Private Sub ButtonBtn_GetForecolor_Click(sender As Object, e As EventArgs) Handles ButtonBtn_GetForecolor.Click
+    Private Sub Btn_GetForecolor_Click(sender As Object, e As EventArgs) Handles Btn_GetForecolor.Click
         Dim ctl As Control = GarvoNex.FindControlByName(CB_Obj_Name.Text)
-        Dim new_color As Color
-
 
         If ctl IsNot Nothing Then
             ColorDialog1.Color = ctl.ForeColor
@@ -114,7 +108,6 @@ Public Class FrmCustom
 
     Private Sub Btn_GetBackcolor_Click(sender As Object, e As EventArgs) Handles Btn_GetBackcolor.Click
         Dim ctl As Control = GarvoNex.FindControlByName(CB_Obj_Name.Text)
-        Dim new_color As Color
 
         If ctl IsNot Nothing Then
             ColorDialog1.Color = ctl.BackColor
@@ -212,11 +205,10 @@ Public Class FrmCustom
                 TB_ImageFile.Text = If(System.IO.Path.GetDirectoryName(OpenFileDialogImage.FileName) = My.Application.Info.DirectoryPath,
                                        System.IO.Path.GetFileName(OpenFileDialogImage.FileName), OpenFileDialogImage.FileName)
 
-                Dim filepath As String = ""
                 ' Path.Combine returns the second path unchanged when it is rooted, so a full path
                 ' from the dialog is kept as is. A bare name is resolved against the application
                 ' folder: "app" plus "a.png" gives "app\a.png".
-                filepath = System.IO.Path.Combine(My.Application.Info.DirectoryPath, OpenFileDialogImage.FileName)
+                Dim filepath As String = System.IO.Path.Combine(My.Application.Info.DirectoryPath, OpenFileDialogImage.FileName)
 
                 If System.IO.File.Exists(filepath) = True Then
                     Try

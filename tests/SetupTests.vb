@@ -93,7 +93,7 @@ Public Class SetupTests
         Assert.AreEqual(New Rectangle(50, 40, 200, 30), f.Device_Name.Bounds)
 
         OnDialog = Sub(d) custom.ColorDialog1.Color = Color.Orange
-        custom.ButtonBtn_GetForecolor.PerformClick()
+        custom.Btn_GetForecolor.PerformClick()
         OnDialog = Sub(d) custom.ColorDialog1.Color = Color.Navy
         custom.Btn_GetBackcolor.PerformClick()
         Dim serif As New Font(FontFamily.GenericSerif, 14)
