@@ -23,7 +23,7 @@ Partial Class FrmFinder
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Btn_Find = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'TextBox1
@@ -34,21 +34,21 @@ Partial Class FrmFinder
         Me.TextBox1.Size = New System.Drawing.Size(531, 183)
         Me.TextBox1.TabIndex = 0
         '
-        'Button1
+        'Btn_Find
         '
-        Me.Button1.Location = New System.Drawing.Point(12, 12)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Find"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Btn_Find.Location = New System.Drawing.Point(12, 12)
+        Me.Btn_Find.Name = "Btn_Find"
+        Me.Btn_Find.Size = New System.Drawing.Size(75, 23)
+        Me.Btn_Find.TabIndex = 1
+        Me.Btn_Find.Text = "Find"
+        Me.Btn_Find.UseVisualStyleBackColor = True
         '
         'FrmFinder
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(555, 311)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Btn_Find)
         Me.Controls.Add(Me.TextBox1)
         Me.Name = "FrmFinder"
         Me.Text = "FrmFinder"
@@ -57,5 +57,5 @@ Partial Class FrmFinder
 
     End Sub
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Btn_Find As System.Windows.Forms.Button
 End Class

@@ -5,8 +5,7 @@ Imports System.Threading
 
 Public Class FrmFinder
     ''' <summary>
-    ''' Must stay equal to RcvPort. The listener, the sender bind and the broadcast target all use
-    ''' this value.
+    ''' UDP port of the listener, the sender bind, the broadcast target and the endpoints below.
     ''' </summary>
     Private Const port As Integer = 4111
 
@@ -22,7 +21,7 @@ Public Class FrmFinder
 
     Public epserver As EndPoint
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FrmFinder_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' IPAddress.Any accepts datagrams on every local interface at this port.
         epserver = New IPEndPoint(IPAddress.Any, port)
@@ -51,16 +50,14 @@ Public Class FrmFinder
 #Region "- variables -"
 
     ' end point that will hold the RRW ip.port
-    Public RRWEndPoint As IPEndPoint = New IPEndPoint(IPAddress.Any, RcvPort)
+    Public RRWEndPoint As IPEndPoint = New IPEndPoint(IPAddress.Any, port)
 
     ' end point that will hold the site ip/port (so that we can reply to various VIPAS units)
-    Public SiteEndPoint As IPEndPoint = New IPEndPoint(IPAddress.Any, RcvPort)
+    Public SiteEndPoint As IPEndPoint = New IPEndPoint(IPAddress.Any, port)
 
     ' the UdpClient class allows us to debug and monitor the data flowing through a port
     Public dgClient As UdpClient
 
-    ' UDP receive port
-    Private Const RcvPort As Integer = 4111
 
     Private ReadOnly UDPReadLock As New Object
 
@@ -78,7 +75,7 @@ Public Class FrmFinder
     ''' </summary>
     Public Sub UDPRecv(ByVal ar As IAsyncResult)
 
-        ' (GP2015 req) added lock so that the data and the RRWEndPoint/SiteEndPoint variables are processed in step
+        ' added lock so that the data and the RRWEndPoint/SiteEndPoint variables are processed in step
         ' with one another for the calling object
         ' but it is set to ignore access conflicts (threads timing out at the same time)
         Dim bytesRec As Byte() = New Byte() {}
@@ -217,9 +214,9 @@ Public Class FrmFinder
         End While
     End Sub
 
-#Region "'Button1 click event"
+#Region "Find button click event"
 
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmFinder_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         closingApp = True
         ' Closing completes the pending BeginReceive, so UDPRecv runs one last time with
         ' EndReceive throwing ObjectDisposedException and bytesRec left empty.
@@ -227,7 +224,7 @@ Public Class FrmFinder
         sendingClient.Close()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Btn_Find_Click(sender As Object, e As EventArgs) Handles Btn_Find.Click
         'Realistically, you can't sendbroadcast message from the same IP and port that you're listening to. 
         'Therefore server and client has to be different application. I tested this by sending a message to 
         'a different machine, and it got received. But the loopback is not working.

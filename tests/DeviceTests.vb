@@ -177,7 +177,7 @@ Public Class DeviceTests
             Main.Btn_Finder.PerformClick()
             Dim finder As Global.GarvoNex.FrmFinder = Global.GarvoNex.My.MyProject.Forms.FrmFinder
             Assert.IsTrue(finder.Visible)
-            finder.Button1.PerformClick()
+            finder.Btn_Find.PerformClick()
             Until(Function() printed.ToString().Contains("received: FENRATRA-462 Stand-in"))
             finder.Close()
         Finally
