@@ -1,6 +1,6 @@
 Public NotInheritable Class SplashScreen
 
-    Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub SplashScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         My.Application.MinimumSplashScreenDisplayTime = 5000
 
@@ -23,7 +23,7 @@ Public NotInheritable Class SplashScreen
     ''' A form shown with ShowDialog is hidden, not disposed, on Close, so the About button can show
     ''' it again.
     ''' </summary>
-    Private Sub Btn_Close_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Close.Click
+    Private Sub Btn_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Close.Click
 
         Me.Hide()
         Me.Close()
