@@ -58,7 +58,6 @@ Public Class FrmFinder
     ' the UdpClient class allows us to debug and monitor the data flowing through a port
     Public dgClient As UdpClient
 
-
     Private ReadOnly UDPReadLock As New Object
 
     ' allows us to stop and start the receive process for individual messages

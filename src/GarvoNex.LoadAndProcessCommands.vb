@@ -281,7 +281,7 @@ Partial Public Class GarvoNex
             ' The row named "GarvoNex" is the form's own row, which is handled above. Any other
             ' name with no matching control becomes a new Button on Tab_Control.
             If oControl Is Nothing And sCtrlName <> "GarvoNex" Then
-                DebugLog("Load)Layout : Creating new control: " & sCtrlName)
+                DebugLog("Load_Layout : Creating new control: " & sCtrlName)
 
                 btTemp = New System.Windows.Forms.Button
                 Tab_Control.Controls.Add(btTemp)

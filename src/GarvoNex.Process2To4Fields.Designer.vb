@@ -55,9 +55,4 @@ Partial Public Class GarvoNex
     Friend WithEvents Process_4_Timer_1_Label As System.Windows.Forms.Label
     Friend WithEvents Process_4_State_5 As System.Windows.Forms.Button
 
-    ''Paths to tabbed apps
-    ''Dataset to manipulate controller data
-
-    '' Data storage for devices, processes, and temperature.
-
 End Class

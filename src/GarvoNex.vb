@@ -73,6 +73,4 @@ Partial Public Class GarvoNex
         End Try
     End Sub
 
-    'Required by the Windows Form Designer
-
 End Class

@@ -38,14 +38,12 @@ Public Class IniFile
     Public Function ReadValue(ByVal section As String, _
                               ByVal key As String) _
                               As String
-        Dim rv As Int32
-
         ' the 255-char buffer is limited.
         Dim retval As New StringBuilder(255)
 
         ' A missing section or key returns "". The buffer size includes the terminating null, so a
         ' 300-character value comes back as its first 254.
-        rv = GetPrivateProfileString(section, key, "", retval, 255, Path)
+        GetPrivateProfileString(section, key, "", retval, 255, Path)
 
         Return retval.ToString
     End Function
