@@ -162,17 +162,23 @@ Public Class FrmCustom
                     If ctl.BackgroundImage IsNot Nothing Then ctl.BackgroundImage.Dispose()
                     ctl.BackgroundImage = Nothing
                 Else
-                    ' Image.FromFile keeps the file open until the image is disposed, so the old
-                    ' image is disposed once the new one has loaded. If loading throws, the control
-                    ' keeps its previous image. A bare name is found beside the executable.
-                    Dim img As Image = Image.FromFile(System.IO.Path.Combine(My.Application.Info.DirectoryPath, TB_ImageFile.Text))
-                    If ctl.BackgroundImage IsNot Nothing Then ctl.BackgroundImage.Dispose()
-                    ctl.BackgroundImage = img
+                    ' A bare name is found beside the executable.
+                    LoadBackgroundImage(ctl, System.IO.Path.Combine(My.Application.Info.DirectoryPath, TB_ImageFile.Text))
                 End If
             Catch ex As Exception
                 MsgBox("Unable to load specified image: " & TB_ImageFile.Text)
             End Try
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Image.FromFile keeps the file open until the image is disposed, so the old image is disposed
+    ''' once the new one has loaded. If loading throws, the control keeps its previous image.
+    ''' </summary>
+    Private Sub LoadBackgroundImage(ctl As Control, file As String)
+        Dim img As Image = Image.FromFile(file)
+        If ctl.BackgroundImage IsNot Nothing Then ctl.BackgroundImage.Dispose()
+        ctl.BackgroundImage = img
     End Sub
 
     Private Sub FrmCustom_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -212,9 +218,7 @@ Public Class FrmCustom
 
                 If System.IO.File.Exists(filepath) = True Then
                     Try
-                        Dim img As Image = Image.FromFile(filepath)
-                        If ctl.BackgroundImage IsNot Nothing Then ctl.BackgroundImage.Dispose()
-                        ctl.BackgroundImage = img
+                        LoadBackgroundImage(ctl, filepath)
                     Catch ex As Exception
                         MsgBox("Unable to load specified image: " & filepath)
                     End Try
