@@ -1,6 +1,6 @@
 ' A stand-in for the FENRATRA controller, not the device: it keeps the device's state, answers the
 ' desktop's HTTP/JSON calls from that state, changes it on each POST, counts the timers of running,
-' unpaused processes, and answers the Finder's UDP discovery datagram.
+' unpaused processes, and answers the Finder's UDP discovery datagram by broadcast, as a device would.
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Text
@@ -31,6 +31,7 @@ Public Class Controller
 
         Finder = New UdpClient()
         Finder.Client.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, True)
+        Finder.EnableBroadcast = True
         Finder.Client.Bind(New IPEndPoint(IPAddress.Parse(FinderAddress), FinderPort))
         Finder.BeginReceive(AddressOf OnDatagram, Nothing)
     End Sub
@@ -127,7 +128,7 @@ Public Class Controller
         Next
     End Sub
 
-    ''' <summary>Answers the discovery datagram FF 04 02 FB to its sender with the device's type and name.</summary>
+    ''' <summary>Answers the discovery datagram FF 04 02 FB with the device's type and name, broadcast on the loopback at the sender's port.</summary>
     Private Sub OnDatagram(ar As IAsyncResult)
         Dim sender As New IPEndPoint(IPAddress.Any, 0)
         Dim data As Byte()
@@ -139,7 +140,7 @@ Public Class Controller
         End Try
         If data.SequenceEqual(New Byte() {&HFF, &H4, &H2, &HFB}) Then
             Dim reply As Byte() = Encoding.UTF8.GetBytes(State("device")("type").ToString() & " " & State("device")("name").ToString())
-            Finder.Send(reply, reply.Length, sender)
+            Finder.Send(reply, reply.Length, New IPEndPoint(IPAddress.Parse("127.255.255.255"), sender.Port))
         End If
     End Sub
 
